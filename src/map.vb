@@ -18,20 +18,14 @@ Public Class Map
     ''' </summary>
     Private Function ConvertCoordX(ByVal P As Integer) As Integer
 
-
-        Dim X As Integer = (P - 250) * 12
-        Return X
+        Return (P - 250) * 12
     End Function
     Private Function ConvertCoordY(ByVal P As Integer) As Integer
 
-        Dim Y As Integer = (250 - P) * 12
-        Return Y
+        Return (250 - P) * 12
     End Function
     Private Function ConvertCoords(ByVal P As Point) As Point
 
-        Dim x As String = (P.X - 250) * 12
-        Dim y As String = (250 - P.Y) * 12
-        Dim c As New Point(x, y)
-        Return c
+        Return New Point((P.X - 250) * 12, (250 - P.Y) * 12)
     End Function
 End Class
