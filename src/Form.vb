@@ -6,25 +6,18 @@ Public Class form
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If televeh.Checked = True Then
-            Dim x As String = ""
-            Dim y As String = ""
-            Dim z As String = ""
-            Dim c As String = ""
-            x = "if(strcmp(cmdtext, " + """" + command.Text + """" + ", true) == 0)"
-            y = "        SetVehiclePos(GetPlayerVehicleID(playerid), " + coords.Text + ");"
-            z = "        SetPlayerPos(playerid, " + coords.Text + ");"
-            c = "    SendClientMessage(playerid, 0x00FFFFAA, " + """" + message.Text + """" + ");"
+            Dim condition As String = "if(strcmp(cmdtext, " + """" + command.Text + """" + ", true) == 0)"
+            Dim moveVehicle As String = "        SetVehiclePos(GetPlayerVehicleID(playerid), " + coords.Text + ");"
+            Dim movePlayer As String = "        SetPlayerPos(playerid, " + coords.Text + ");"
+            Dim sendMessage As String = "    SendClientMessage(playerid, 0x00FFFFAA, " + """" + message.Text + """" + ");"
             ' The vehicle is moved only when the player is its driver; otherwise only the player
             ' is moved. The message and return follow in both cases.
-            Code.Text = x + vbCrLf + "{" + vbCrLf + "    if(IsPlayerInAnyVehicle(playerid) && GetPlayerState(playerid) == PLAYER_STATE_DRIVER)" + vbCrLf + "    {" + vbCrLf + y + vbCrLf + "    }" + vbCrLf + "    else" + vbCrLf + "    {" + vbCrLf + z + vbCrLf + "    }" + vbCrLf + c + vbCrLf + "    return 1;" + vbCrLf + "}"
+            Code.Text = condition + vbCrLf + "{" + vbCrLf + "    if(IsPlayerInAnyVehicle(playerid) && GetPlayerState(playerid) == PLAYER_STATE_DRIVER)" + vbCrLf + "    {" + vbCrLf + moveVehicle + vbCrLf + "    }" + vbCrLf + "    else" + vbCrLf + "    {" + vbCrLf + movePlayer + vbCrLf + "    }" + vbCrLf + sendMessage + vbCrLf + "    return 1;" + vbCrLf + "}"
         Else
-            Dim x As String = ""
-            Dim y As String = ""
-            Dim z As String = ""
-            x = "if(strcmp(cmdtext, " + """" + command.Text + """" + ", true) == 0)"
-            y = "    SetPlayerPos(playerid, " + coords.Text + ");"
-            z = "    SendClientMessage(playerid, 0x00FFFFAA, " + """" + message.Text + """" + ");"
-            Code.Text = x + vbCrLf + "{" + vbCrLf + y + vbCrLf + z + vbCrLf + "    return 1;" + vbCrLf + "}"
+            Dim condition As String = "if(strcmp(cmdtext, " + """" + command.Text + """" + ", true) == 0)"
+            Dim movePlayer As String = "    SetPlayerPos(playerid, " + coords.Text + ");"
+            Dim sendMessage As String = "    SendClientMessage(playerid, 0x00FFFFAA, " + """" + message.Text + """" + ");"
+            Code.Text = condition + vbCrLf + "{" + vbCrLf + movePlayer + vbCrLf + sendMessage + vbCrLf + "    return 1;" + vbCrLf + "}"
         End If
     End Sub
 
